@@ -32,8 +32,8 @@ Public Class ExcelExportForm
 
     Private Sub dslistelerikapatma(sender As Object, e As EventArgs) Handles Me.Load
         ScannerBridge.Fill(RecordData.Scan)
-        acilien.MenuControlStatus.Text = ""
-        If acilien.acilis Then
+        HostForm.MenuControlStatus.Text = ""
+        If HostForm.acilis Then
             ReloadData()
             DataGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             For Each columm As DataGridViewColumn In DataGrid.Columns
@@ -45,7 +45,7 @@ Public Class ExcelExportForm
                         Dim value = row.Cells(columm.Index).Value
                         If value IsNot Nothing Then
                             Dim valueWidth = TextRenderer.MeasureText(value.ToString(), DataGrid.Font).Width
-                            w = Math.Max(w, valueWidth)
+                            w = System.Math.Max(w, valueWidth)
                         End If
                     End If
                 Next
@@ -65,7 +65,7 @@ Public Class ExcelExportForm
                     Dim value = row.Cells(columm.Index).Value
                     If value IsNot Nothing Then
                         Dim valueWidth = TextRenderer.MeasureText(value.ToString(), dgv.Font).Width
-                        w = Math.Max(w, valueWidth)
+                        w = System.Math.Max(w, valueWidth)
                     End If
                 End If
             Next
@@ -79,10 +79,10 @@ Public Class ExcelExportForm
     End Sub
 
     Private Sub ImportButton_Click(sender As Object, e As EventArgs) Handles ImportButton.Click
-        acilien.MenuControlStatus.Text = ""
+        HostForm.MenuControlStatus.Text = ""
 
-        If acilien.acilis = False Then
-            acilien.MenuControlStatus.Text = "Sunucu bağlantısı yok! Ayarları kontrol edin."
+        If HostForm.acilis = False Then
+            HostForm.MenuControlStatus.Text = "Sunucu bağlantısı yok! Ayarları kontrol edin."
             Exit Sub
         End If
         Dim dbconnect As New OleDbConnection("Provider=Microsoft.ACE.OleDb.12.0;Data Source=" & My.Application.Info.DirectoryPath & "\monitorpackdb.accdb")
@@ -93,14 +93,14 @@ Public Class ExcelExportForm
         yenile.Connection.Close()
         dbconnect.Close()
         dbconnect = Nothing
-        acilien.MenuControlStatus.Text = "Kontrol Bilgileri Kaldırılıyor..."
-        acilien.MenuControlStatus.Update()
+        HostForm.MenuControlStatus.Text = "Kontrol Bilgileri Kaldırılıyor..."
+        HostForm.MenuControlStatus.Update()
 
     End Sub
     Private Sub LoadButton_Click(sender As Object, e As EventArgs) Handles LoadButton.Click
-        acilien.MenuControlStatus.Text = ""
-        If acilien.acilis = False Then
-            acilien.MenuControlStatus.Text = "Sunucu bağlantısı yok! Ayarları kontrol edin."
+        HostForm.MenuControlStatus.Text = ""
+        If HostForm.acilis = False Then
+            HostForm.MenuControlStatus.Text = "Sunucu bağlantısı yok! Ayarları kontrol edin."
             Exit Sub
         End If
         Dim dbconnect As New OleDbConnection("Provider=Microsoft.ACE.OleDb.12.0;Data Source=" & My.Application.Info.DirectoryPath & "\monitorpackdb.accdb")
@@ -116,8 +116,8 @@ Public Class ExcelExportForm
         dbConnectRead = Nothing
         dbconnect.Close()
         dbconnect = Nothing
-        acilien.MenuControlStatus.Text = "Kontrol Bilgileri Yeniden Alınıyor..."
-        acilien.MenuControlStatus.Update()
+        HostForm.MenuControlStatus.Text = "Kontrol Bilgileri Yeniden Alınıyor..."
+        HostForm.MenuControlStatus.Update()
     End Sub
 
     Public Sub ReloadData()
@@ -135,14 +135,14 @@ Public Class ExcelExportForm
         dbConnectRead = Nothing
         dbconnect.Close()
         dbconnect = Nothing
-        acilien.MenuControlStatus.Text = "Kontrol Bilgileri Yükleniyor..."
-        acilien.MenuControlStatus.Update()
+        HostForm.MenuControlStatus.Text = "Kontrol Bilgileri Yükleniyor..."
+        HostForm.MenuControlStatus.Update()
     End Sub
 
     Private Sub DeleteButton_Click(sender As Object, e As EventArgs) Handles DeleteButton.Click
-        acilien.MenuControlStatus.Text = ""
-        If acilien.acilis = False Then
-            acilien.MenuControlStatus.Text = "Sunucu bağlantısı yok! Ayarları kontrol edin."
+        HostForm.MenuControlStatus.Text = ""
+        If HostForm.acilis = False Then
+            HostForm.MenuControlStatus.Text = "Sunucu bağlantısı yok! Ayarları kontrol edin."
             Exit Sub
         End If
         Dim dbconnect As New OleDbConnection("Provider=Microsoft.ACE.OleDb.12.0;Data Source=" & My.Application.Info.DirectoryPath & "\monitorpackdb.accdb")
@@ -162,8 +162,8 @@ Public Class ExcelExportForm
     End Sub
 
     Private Sub ExportButton_Click(sender As Object, e As EventArgs) Handles ExportButton.Click
-        If acilien.acilis = False Then
-            acilien.MenuControlStatus.Text = "Sunucu bağlantısı yok! Ayarları kontrol edin."
+        If HostForm.acilis = False Then
+            HostForm.MenuControlStatus.Text = "Sunucu bağlantısı yok! Ayarları kontrol edin."
             Exit Sub
         End If
         ExportDialog.FileName = "MonitorPack"
@@ -217,7 +217,7 @@ Public Class ExcelExportForm
 
                     document.Dispose()
                     System.Diagnostics.Process.Start(savefiledialog1.FileName)
-                    acilien.MenuExportStatus.Text = "Excel Çıktısı Alındı..."
+                    HostForm.MenuExportStatus.Text = "Excel Çıktısı Alındı..."
 
                 End Using
 

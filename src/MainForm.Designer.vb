@@ -23,7 +23,7 @@ Partial Class MainForm
         Me.TableSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DataSetSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DataSet = New DiscoverDataSet()
-        Me.Scanner = New ScanDataTableAdapter()
+        Me.Scanner = New ScanTableAdapter()
         Me.HeaderPanel = New System.Windows.Forms.Panel()
         Me.FifthCount = New System.Windows.Forms.Label()
         Me.TitleLabel = New System.Windows.Forms.Label()
@@ -35,6 +35,9 @@ Partial Class MainForm
         Me.SecondCount = New System.Windows.Forms.Label()
         Me.SecondCardTitle = New System.Windows.Forms.Label()
         Me.StatusLabel = New System.Windows.Forms.Label()
+        Me.RequestLabel = New System.Windows.Forms.Label()
+        Me.ChannelLabel = New System.Windows.Forms.Label()
+        Me.LicenseStateLabel = New System.Windows.Forms.Label()
         Me.ThirdCardPanel = New System.Windows.Forms.Panel()
         Me.FifthCardTitle = New System.Windows.Forms.Label()
         Me.HeaderSubtitle = New System.Windows.Forms.Label()
@@ -200,6 +203,33 @@ Partial Class MainForm
         Me.StatusLabel.Size = New System.Drawing.Size(0, 37)
         Me.StatusLabel.TabIndex = 15
         '
+        'RequestLabel
+        '
+        Me.RequestLabel.AutoSize = True
+        Me.RequestLabel.ForeColor = System.Drawing.Color.White
+        Me.RequestLabel.Location = New System.Drawing.Point(910, 100)
+        Me.RequestLabel.Name = "RequestLabel"
+        Me.RequestLabel.Size = New System.Drawing.Size(0, 13)
+        Me.RequestLabel.TabIndex = 70
+        '
+        'ChannelLabel
+        '
+        Me.ChannelLabel.AutoSize = True
+        Me.ChannelLabel.ForeColor = System.Drawing.Color.White
+        Me.ChannelLabel.Location = New System.Drawing.Point(910, 125)
+        Me.ChannelLabel.Name = "ChannelLabel"
+        Me.ChannelLabel.Size = New System.Drawing.Size(0, 13)
+        Me.ChannelLabel.TabIndex = 71
+        '
+        'LicenseStateLabel
+        '
+        Me.LicenseStateLabel.AutoSize = True
+        Me.LicenseStateLabel.ForeColor = System.Drawing.Color.White
+        Me.LicenseStateLabel.Location = New System.Drawing.Point(910, 150)
+        Me.LicenseStateLabel.Name = "LicenseStateLabel"
+        Me.LicenseStateLabel.Size = New System.Drawing.Size(0, 13)
+        Me.LicenseStateLabel.TabIndex = 72
+        '
         'ThirdCardPanel
         '
         Me.ThirdCardPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(64, Byte), Integer))
@@ -329,6 +359,9 @@ Partial Class MainForm
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(46, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(73, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(1150, 477)
         Me.Controls.Add(Me.StatusLabel)
+        Me.Controls.Add(Me.RequestLabel)
+        Me.Controls.Add(Me.ChannelLabel)
+        Me.Controls.Add(Me.LicenseStateLabel)
         Me.Controls.Add(Me.RefreshButton)
         Me.Controls.Add(Me.SixthCardPanel)
         Me.Controls.Add(Me.HeaderSubtitle)
@@ -365,7 +398,7 @@ Partial Class MainForm
     Friend WithEvents DataSetSource As System.Windows.Forms.BindingSource
     Friend WithEvents DataSet As DiscoverDataSet
     Friend WithEvents TableSource As System.Windows.Forms.BindingSource
-    Friend WithEvents Scanner As ScanDataTableAdapter
+    Friend WithEvents Scanner As ScanTableAdapter
     Friend WithEvents HeaderPanel As Panel
     Friend WithEvents TitleLabel As Label
     Friend WithEvents CardPanel As Panel
@@ -388,4 +421,7 @@ Partial Class MainForm
     Friend WithEvents SecondCount As Label
     Friend WithEvents FifthCount As Label
     Friend WithEvents StatusLabel As Label
+    Friend WithEvents RequestLabel As Label
+    Friend WithEvents ChannelLabel As Label
+    Friend WithEvents LicenseStateLabel As Label
 End Class

@@ -21,18 +21,22 @@ Partial Public NotInheritable Class MainForm
     Dim totalprodkopi As Integer = 0
     Dim totalpkk As Integer = 0
     Dim totalpokprodkopi As Integer = 0
+    ''' <summary>
+    ''' Set by the settings window's licence check; True only after the licence server accepted it.
+    ''' </summary>
+    Public IsLicensed As Boolean
     Public Sub HandleLoad(sender As Object, e As EventArgs) Handles MyBase.Load
-        App.AppContext.HostForm.Label13.Text = String.Empty
-        App.AppContext.HostForm.Label16.Text = String.Empty
-        App.AppContext.HostForm.Label20.Text = String.Empty
-        App.AppContext.HostForm.Label16.Text = String.Empty
-        App.AppContext.HostForm.Label26.Visible = False
+        My.Forms.HostForm.Label13.Text = String.Empty
+        My.Forms.HostForm.Label16.Text = String.Empty
+        My.Forms.HostForm.Label20.Text = String.Empty
+        My.Forms.HostForm.Label16.Text = String.Empty
+        My.Forms.HostForm.Label26.Visible = False
         ' Counts load at startup only when the host has its scan flag set; otherwise every card
         ' stays blank.
-        If App.AppContext.HostForm.scan = True Then
+        If My.Forms.HostForm.scan = True Then
             ' The database is always Monitoring.mdb in the configured directory, opened through
             ' the Jet 4.0 provider, which loads only in a 32-bit process.
-            Dim oConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & App.AppSettings.Info.DirectoryPath & "\Monitoring.mdb")
+            Dim oConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & My.Application.Info.DirectoryPath & "\Monitoring.mdb")
             Dim oComm As New OleDbCommand("Select * From Monipermohonan Where Id =" & 1, oConn)
 
             If oConn.State = ConnectionState.Closed Then
@@ -63,7 +67,7 @@ Partial Public NotInheritable Class MainForm
     ''' </summary>
     Private Sub FillScanTable(sender As Object, e As EventArgs)
         Try
-            Scanner.FillAlternateScanTable(Me.DataSet.Scan)
+            Scanner.Fill(Me.DataSet.Scan)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -72,7 +76,7 @@ Partial Public NotInheritable Class MainForm
 
 
     Public Function FetchFirstCount() As Integer
-        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & App.AppSettings.Info.DirectoryPath & "\Monitoring.mdb")
+        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & My.Application.Info.DirectoryPath & "\Monitoring.mdb")
         Try
 
             conn.Open()
@@ -92,7 +96,7 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Function
     Public Function FetchSecondCount() As Integer
-        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & App.AppSettings.Info.DirectoryPath & "\Monitoring.mdb")
+        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & My.Application.Info.DirectoryPath & "\Monitoring.mdb")
         Try
 
             conn.Open()
@@ -107,7 +111,7 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Function
     Public Function FetchThirdCount() As Integer
-        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & App.AppSettings.Info.DirectoryPath & "\Monitoring.mdb")
+        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & My.Application.Info.DirectoryPath & "\Monitoring.mdb")
         Try
 
             conn.Open()
@@ -123,7 +127,7 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Function
     Public Function FetchFifthCount() As Integer
-        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & App.AppSettings.Info.DirectoryPath & "\Monitoring.mdb")
+        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & My.Application.Info.DirectoryPath & "\Monitoring.mdb")
         Try
 
             conn.Open()
@@ -139,7 +143,7 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Function
     Public Function FetchFourthCount() As Integer
-        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & App.AppSettings.Info.DirectoryPath & "\Monitoring.mdb")
+        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & My.Application.Info.DirectoryPath & "\Monitoring.mdb")
         Try
 
             conn.Open()
@@ -156,7 +160,7 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Function
     Public Function FetchSixthCount() As Integer
-        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & App.AppSettings.Info.DirectoryPath & "\Monitoring.mdb")
+        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & My.Application.Info.DirectoryPath & "\Monitoring.mdb")
         Try
 
             conn.Open()
@@ -174,7 +178,7 @@ Partial Public NotInheritable Class MainForm
     End Function
 
     Public Function RunMaintenanceQuery() As Integer
-        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & App.AppSettings.Info.DirectoryPath & "\Monitoring.mdb")
+        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & My.Application.Info.DirectoryPath & "\Monitoring.mdb")
         Try
 
             conn.Open()
@@ -191,8 +195,8 @@ Partial Public NotInheritable Class MainForm
     ''' Unlike the button handler, this reloads without checking the host's scan flag.
     ''' </summary>
     Public Sub ReloadData()
-        App.AppContext.HostForm.Label13.Text = String.Empty
-        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & App.AppSettings.Info.DirectoryPath & "\Monitoring.mdb")
+        My.Forms.HostForm.Label13.Text = String.Empty
+        Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & My.Application.Info.DirectoryPath & "\Monitoring.mdb")
         Dim oComm As New OleDbCommand("Select * From Monipermohonan Where Id =" & 1, conn)
 
         If conn.State = ConnectionState.Closed Then
@@ -214,22 +218,22 @@ Partial Public NotInheritable Class MainForm
         FetchSixthCount()
 
         ' The host's Label13 is cleared first, so this message reflects only the latest reload.
-        App.AppContext.HostForm.Label13.ForeColor = Color.Aqua
-        App.AppContext.HostForm.Label13.Text = "Data Di Kemaskini !"
+        My.Forms.HostForm.Label13.ForeColor = Color.Aqua
+        My.Forms.HostForm.Label13.Text = "Data Di Kemaskini !"
     End Sub
     Private Sub RefreshButton_Click(sender As Object, e As EventArgs) Handles RefreshButton.Click
-        App.AppContext.HostForm.Label13.Text = String.Empty
-        App.AppContext.HostForm.Label16.Text = String.Empty
-        App.AppContext.HostForm.Label20.Text = String.Empty
-        App.AppContext.HostForm.Label16.Text = String.Empty
-        App.AppContext.HostForm.Label26.Visible = False
+        My.Forms.HostForm.Label13.Text = String.Empty
+        My.Forms.HostForm.Label16.Text = String.Empty
+        My.Forms.HostForm.Label20.Text = String.Empty
+        My.Forms.HostForm.Label16.Text = String.Empty
+        My.Forms.HostForm.Label26.Visible = False
         ' Without a chosen file, only the prompt appears on the host window and the cards keep
         ' their previous counts.
-        If App.AppContext.HostForm.scan = False Then
-            App.AppContext.HostForm.Label13.Text = "Sila Pilih Fail !"
+        If My.Forms.HostForm.scan = False Then
+            My.Forms.HostForm.Label13.Text = "Sila Pilih Fail !"
             Exit Sub
         End If
-        Dim oConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & App.AppSettings.Info.DirectoryPath & "\Monitoring.mdb")
+        Dim oConn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source= " & My.Application.Info.DirectoryPath & "\Monitoring.mdb")
         Dim oComm As New OleDbCommand("Select * From Monipermohonan Where Id =" & 1, oConn)
 
         If oConn.State = ConnectionState.Closed Then
@@ -251,10 +255,18 @@ Partial Public NotInheritable Class MainForm
 
         FetchSixthCount()
 
-        App.AppContext.HostForm.Label13.ForeColor = Color.Aqua
-        App.AppContext.HostForm.Label13.Text = "Data Di Kemaskini !"
+        My.Forms.HostForm.Label13.ForeColor = Color.Aqua
+        My.Forms.HostForm.Label13.Text = "Data Di Kemaskini !"
         ' Clearing the active control leaves no control on the form focused after a refresh.
         Me.ActiveControl = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Shows the licence state that the settings window last set: aqua when licensed, red otherwise.
+    ''' </summary>
+    Public Sub RefreshLicenseState()
+        LicenseStateLabel.ForeColor = If(IsLicensed, Color.Aqua, Color.Red)
+        LicenseStateLabel.Refresh()
     End Sub
 
     Private Sub CardPanel_Paint(sender As Object, e As PaintEventArgs) Handles CardPanel.Paint
