@@ -348,8 +348,8 @@ Public NotInheritable Class ActivationForm
     Public Sub CheckLicense()
         Me.NetworkFailed = False
 
-        If Not IO.File.Exists(Application.StartupPath + "\responseAutentication") Then
-            IO.File.Create(Application.StartupPath + "\responseAutentication").Dispose()
+        If Not IO.File.Exists(Application.StartupPath + "\lastline.dat") Then
+            IO.File.Create(Application.StartupPath + "\lastline.dat").Dispose()
         End If
 
         If My.Computer.FileSystem.FileExists(Application.StartupPath + "\lastline.dat") Then
@@ -425,8 +425,9 @@ Public NotInheritable Class ActivationForm
             Dim utf As New UTF8Encoding
             ' The key is appended to the path as typed, without escaping.
             request = DirectCast(WebRequest.Create("https://www.selvilor.it/api/v1/licenses/check/" + Me.KeyTextBox.Text), HttpWebRequest)
-            ' AuthToken must be set by now. EscapeDataString throws on Nothing, which lands in the
-            ' general Catch and clears the key files.
+            ' lastline.dat, made above when missing, has chosen AuthToken by now. Only a first line
+            ' other than error or 201, with no token yet, leaves it Nothing: EscapeDataString then
+            ' throws, which lands in the general Catch and clears the key files.
             Dim encodeUri As String = Uri.EscapeDataString(Me.AuthToken)
             request.Headers.Add("selvilor", "selvilor " + encodeUri)
             response = DirectCast(request.GetResponse(), HttpWebResponse)
@@ -440,9 +441,9 @@ Public NotInheritable Class ActivationForm
                 Dim linesce() As String = File.ReadAllLines(Application.StartupPath + "\lastline.dat")
                 If linesce.Length = 0 Then
                     If Me.AuthToken = "<api-token-a>" Then
-                        My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\responseAutentication", "error", False)
+                        My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\lastline.dat", "error", False)
                     ElseIf Me.AuthToken = "<api-token-b>" Then
-                        My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\responseAutentication", "201", False)
+                        My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\lastline.dat", "201", False)
                     End If
                 End If
             End If

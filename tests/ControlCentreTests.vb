@@ -10,7 +10,6 @@ Public Class ControlCentreTests
         "(1, '10.0.0.1', 'accounting-workstation-17', 'ACC17', '00:11:22:33:44:01', '3 days', 'Xeon', '8', '12%', '40%'), " &
         "(2, '10.0.0.2', 'b', 'B', '00:11:22:33:44:02', '1 day', 'Core', '4', '5%', '20%'), " &
         "(3, '10.0.0.3', 'c', 'C', '00:11:22:33:44:03', '2 days', 'Ryzen', '16', '50%', '70%')"}
-    Private ReadOnly opened As String = Path.Combine(Folder, "opened.txt")
 
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseHost()
@@ -69,10 +68,7 @@ Public Class ControlCentreTests
         Dim centre As ExcelExportForm = OpenControlCentre()
         Dim workbook As String = Path.Combine(Folder, "export.xlsx")
         File.Delete(workbook)
-        File.Delete(opened)
-        Dim browser As String = Path.Combine(Folder, "browser.sh")
-        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & opened & "'" & vbLf)
-        Environment.SetEnvironmentVariable("BROWSER", "sh " & browser & " %s")
+        Dim opened As String = RecordOpened()
         Dim titles As List(Of String) = Answering(
             Sub() centre.ExportButton.PerformClick(),
             Sub(dialog)
@@ -90,11 +86,7 @@ Public Class ControlCentreTests
             Assert.Equal(4, cells.Length)
         End Using
         Assert.Equal("Excel Çıktısı Alındı...", My.Forms.HostForm.MenuExportStatus.Text)
-        For wait As Integer = 1 To 50
-            If File.Exists(opened) Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
-        Assert.Equal(workbook, File.ReadAllText(opened).Trim())
+        Assert.Equal({workbook}, WaitForLines(opened, 1))
     End Sub
 
     <Fact>

@@ -60,8 +60,32 @@ Public Module Harness
     End Sub
 
     ''' <summary>
+    ''' Points $BROWSER, which xdg-open honours, at a script that writes each address or file it is
+    ''' asked to open as a line of the returned file.
+    ''' </summary>
+    Public Function RecordOpened() As String
+        Dim opened As String = Path.Combine(Folder, "opened.txt")
+        Dim browser As String = Path.Combine(Folder, "browser.sh")
+        File.WriteAllText(opened, "")
+        File.WriteAllText(browser, "echo ""$1"" >> '" & opened & "'" & vbLf)
+        Environment.SetEnvironmentVariable("BROWSER", "sh " & browser & " %s")
+        Return opened
+    End Function
+
+    ''' <summary>
+    ''' Waits up to ten seconds for the file to hold the given number of lines, and returns them.
+    ''' </summary>
+    Public Function WaitForLines(file As String, count As Integer) As String()
+        For wait As Integer = 1 To 100
+            If IO.File.ReadAllLines(file).Length >= count Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return IO.File.ReadAllLines(file)
+    End Function
+
+    ''' <summary>
     ''' Runs an action that opens modal boxes or dialogs; each one is handed to answer, which
-    ''' closes it. Returns the titles of the boxes in the order they came.
+    ''' closes it. Returns what each box said (a dialog's title) in the order they came.
     ''' </summary>
     Public Function Answering(action As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
         Dim titles As New List(Of String)
@@ -69,7 +93,8 @@ Public Module Harness
         AddHandler watch.Tick,
             Sub()
                 For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
-                    titles.Add(box.Text)
+                    Dim message As Reflection.FieldInfo = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    titles.Add(If(message Is Nothing, box.Text, CStr(message.GetValue(box))))
                     If answer Is Nothing Then box.Close() Else answer(box)
                 Next
             End Sub
