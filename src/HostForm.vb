@@ -19,10 +19,17 @@ Public NotInheritable Class HostForm
         Me.ShowScreen(My.Forms.MainForm)
     End Sub
 
+    ''' <summary>
+    ''' Each screen is added once and stays; the others are hidden behind the one shown.
+    ''' </summary>
     Private Sub ShowScreen(screen As Form)
-        screen.TopLevel = False
-        Me.ContentPanel.Controls.Clear()
-        Me.ContentPanel.Controls.Add(screen)
+        For Each shown As Control In Me.ContentPanel.Controls
+            shown.Hide()
+        Next
+        If screen.Parent IsNot Me.ContentPanel Then
+            screen.TopLevel = False
+            Me.ContentPanel.Controls.Add(screen)
+        End If
         screen.Show()
     End Sub
 

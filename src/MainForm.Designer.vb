@@ -207,7 +207,7 @@ Partial Class MainForm
         '
         Me.RequestLabel.AutoSize = True
         Me.RequestLabel.ForeColor = System.Drawing.Color.White
-        Me.RequestLabel.Location = New System.Drawing.Point(910, 100)
+        Me.RequestLabel.Location = New System.Drawing.Point(80, 385)
         Me.RequestLabel.Name = "RequestLabel"
         Me.RequestLabel.Size = New System.Drawing.Size(0, 13)
         Me.RequestLabel.TabIndex = 70
@@ -216,7 +216,7 @@ Partial Class MainForm
         '
         Me.ChannelLabel.AutoSize = True
         Me.ChannelLabel.ForeColor = System.Drawing.Color.White
-        Me.ChannelLabel.Location = New System.Drawing.Point(910, 125)
+        Me.ChannelLabel.Location = New System.Drawing.Point(80, 410)
         Me.ChannelLabel.Name = "ChannelLabel"
         Me.ChannelLabel.Size = New System.Drawing.Size(0, 13)
         Me.ChannelLabel.TabIndex = 71
@@ -225,7 +225,7 @@ Partial Class MainForm
         '
         Me.LicenseStateLabel.AutoSize = True
         Me.LicenseStateLabel.ForeColor = System.Drawing.Color.White
-        Me.LicenseStateLabel.Location = New System.Drawing.Point(910, 150)
+        Me.LicenseStateLabel.Location = New System.Drawing.Point(80, 435)
         Me.LicenseStateLabel.Name = "LicenseStateLabel"
         Me.LicenseStateLabel.Size = New System.Drawing.Size(0, 13)
         Me.LicenseStateLabel.TabIndex = 72
