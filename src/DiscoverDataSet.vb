@@ -15,22 +15,6 @@ Public Class ScanDataTable
 End Class
 
 ''' <summary>
-''' The dashboard's data: the Scan table, and BindingSource1, the table that MainForm's TableSource
-''' binds.
-''' </summary>
-<System.ComponentModel.DesignerCategory("code")>
-Public Class DiscoverDataSet
-    Inherits DataSet
-
-    Public ReadOnly Property Scan As New ScanDataTable
-
-    Public Sub New()
-        Me.Tables.Add(Me.Scan)
-        Me.Tables.Add("BindingSource1")
-    End Sub
-End Class
-
-''' <summary>
 ''' The control centre's data: the Scan table that its grid binds.
 ''' </summary>
 <System.ComponentModel.DesignerCategory("code")>
@@ -41,5 +25,18 @@ Public Class RecordDataSet
 
     Public Sub New()
         Me.Tables.Add(Me.Scan)
+    End Sub
+End Class
+
+''' <summary>
+''' The dashboard's data: the Scan table, and BindingSource1, the table that MainForm's TableSource
+''' binds.
+''' </summary>
+<System.ComponentModel.DesignerCategory("code")>
+Public Class DiscoverDataSet
+    Inherits RecordDataSet
+
+    Public Sub New()
+        Me.Tables.Add("BindingSource1")
     End Sub
 End Class
