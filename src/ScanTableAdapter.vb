@@ -9,12 +9,19 @@ Public Class ScanTableAdapter
 
     Public Property ClearBeforeFill As Boolean = True
 
+    ''' <summary>
+    ''' Without monitorpackdb.accdb in the program folder (HostForm's test for acilis), the table is
+    ''' only cleared and no connection is opened.
+    ''' </summary>
     Public Function Fill(dataTable As ScanDataTable) As Integer
-        Dim dbconnect As New OleDbConnection("Provider=Microsoft.ACE.OleDb.12.0;Data Source=" & My.Application.Info.DirectoryPath & "\monitorpackdb.accdb")
-        Dim dbConnectRead As New OleDbCommand("SELECT id, IpAddress, Name, NetBIOSName, MacAddress, UpTime, CpuName, CpuCore, CpuUsage, MemoryUsage FROM Scan", dbconnect)
         If Me.ClearBeforeFill Then
             dataTable.Clear()
         End If
+        If Not IO.File.Exists(IO.Path.Combine(My.Application.Info.DirectoryPath, "monitorpackdb.accdb")) Then
+            Return 0
+        End If
+        Dim dbconnect As New OleDbConnection("Provider=Microsoft.ACE.OleDb.12.0;Data Source=" & My.Application.Info.DirectoryPath & "\monitorpackdb.accdb")
+        Dim dbConnectRead As New OleDbCommand("SELECT id, IpAddress, Name, NetBIOSName, MacAddress, UpTime, CpuName, CpuCore, CpuUsage, MemoryUsage FROM Scan", dbconnect)
         Try
             dbconnect.Open()
             Return New OleDbDataAdapter(dbConnectRead).Fill(dataTable)

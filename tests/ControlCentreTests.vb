@@ -90,16 +90,17 @@ Public Class ControlCentreTests
     End Sub
 
     <Fact>
-    Public Sub WithoutTheDatabaseFlagEachButtonRefusesAndChangesNothing()
-        Dim centre As ExcelExportForm = OpenControlCentre()
-        My.Forms.HostForm.acilis = False
+    Public Sub WithoutTheDatabaseItOpensEmptyAndEachButtonSaysThereIsNoConnection()
+        RemoveDatabase("monitorpackdb.accdb")
+        StartHost().ControlCentreButton.PerformClick()
+        Dim centre As ExcelExportForm = My.Forms.ExcelExportForm
+        Assert.True(centre.Visible)
+        Assert.Equal(0, centre.DataGrid.RowCount)
         For Each button As Button In {centre.ImportButton, centre.LoadButton, centre.DeleteButton, centre.ExportButton}
             My.Forms.HostForm.MenuControlStatus.Text = ""
-            centre.DataGrid.Rows(0).Selected = True
             Assert.Empty(Answering(Sub() button.PerformClick()))
             Assert.Equal("Sunucu bağlantısı yok! Ayarları kontrol edin.", My.Forms.HostForm.MenuControlStatus.Text)
         Next
-        Assert.Equal(3L, Query("monitorpackdb.accdb", "SELECT count(*) FROM Scan"))
-        Assert.Equal({1L, 2L, 3L}, Ids(centre.DataGrid))
+        Assert.False(File.Exists(Path.Combine(Folder, "monitorpackdb.accdb")))
     End Sub
 End Class
