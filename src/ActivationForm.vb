@@ -47,8 +47,8 @@ Public NotInheritable Class ActivationForm
 
     ''' <summary>
     ''' Shows this folder's executable version next to the text the server publishes, and offers the
-    ''' download page when the server text sorts after it. Every failure falls into the empty Catch,
-    ''' so a network error leaves the labels as they were.
+    ''' download page when the server's version number is higher. Every failure falls into the empty
+    ''' Catch, so a network error leaves the labels as they were.
     ''' </summary>
     Public Sub CheckVersionUpdate()
         Try
@@ -74,6 +74,7 @@ Public NotInheritable Class ActivationForm
 
             localAppVersion = Application.ProductVersion
             Dim res As String = WebreaderVersion.ReadToEnd()
+            WebResponse.Close()
 
 
             Me.ProductVersionLabel.Update()
@@ -82,9 +83,8 @@ Public NotInheritable Class ActivationForm
             Me.LatestVersionLabel.Text = res.ToString
 
             Me.LatestVersionLabel.Update()
-            ' Compares the two label texts as strings, character by character, not as version
-            ' numbers.
-            If Me.LatestVersionLabel.Text > Me.ProductVersionLabel.Text Then
+            ' Compares the two label texts as version numbers, without the line break.
+            If New Version(Me.LatestVersionLabel.Text.Trim()) > New Version(Me.ProductVersionLabel.Text) Then
                 Select Case MessageBox.Show("There is an update to install, do you want to open the download page?", "Update",
                                MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
@@ -116,11 +116,12 @@ Public NotInheritable Class ActivationForm
             Dim WebreaderVersion As New StreamReader(WebResponse.GetResponseStream)
             Dim localAppVersion As String = Application.ProductVersion
             Dim res As String = WebreaderVersion.ReadToEnd()
+            WebResponse.Close()
             Me.LocalVersionValueLabel.Text = localAppVersion.ToString
             Me.LocalVersionValueLabel.Update()
             Me.RemoteVersionValueLabel.Text = res.ToString
 
-            If Me.RemoteVersionValueLabel.Text > Me.LocalVersionValueLabel.Text Then
+            If New Version(Me.RemoteVersionValueLabel.Text.Trim()) > New Version(Me.LocalVersionValueLabel.Text) Then
                 Select Case MessageBox.Show("There is an update to install, do you want to open the download page?", "Update",
                                MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
@@ -1096,13 +1097,16 @@ Public NotInheritable Class ActivationForm
     End Sub
 
     Private Sub CopyLicenseButton_Click(sender As Object, e As EventArgs) Handles CopyLicenseButton.Click
-        ' Copies the network address shown in MacAddressLabel.
+        ' Copies the network address shown in MacAddressLabel. Clipboard.SetText rejects an empty
+        ' string, so an empty address copies nothing.
+        If Me.MacAddressLabel.Text = String.Empty Then Return
         Clipboard.SetText(Me.MacAddressLabel.Text)
         MsgBox("Text copied!", MsgBoxStyle.Information, "OK")
     End Sub
 
     Private Sub CopyKeyButton_Click(sender As Object, e As EventArgs) Handles CopyKeyButton.Click
-        ' Clipboard.SetText rejects an empty string, so an empty key box throws here.
+        ' Clipboard.SetText rejects an empty string, so an empty key box copies nothing.
+        If Me.KeyTextBox.Text = String.Empty Then Return
         Clipboard.SetText(Me.KeyTextBox.Text)
         MsgBox("Text copied!", MsgBoxStyle.Information, "OK")
     End Sub

@@ -51,6 +51,7 @@ Partial Public NotInheritable Class MainForm
             ' DataSet the binding sources use.
             dataAdapter.Fill(ds, "BindingSource1")
 
+            oConn.Dispose()
             oConn = Nothing
             FetchFirstCount()
             FetchSecondCount()
@@ -164,9 +165,8 @@ Partial Public NotInheritable Class MainForm
         Try
 
             conn.Open()
-            ' This runs the same count as FetchSecondCount, so the sixth and second cards always
-            ' show the same number.
-            Dim cmd As New OleDbCommand("SELECT count(*) from config_mf", conn)
+            ' The stock total: the rows of Stok_pokok and Stok_prodkopi together.
+            Dim cmd As New OleDbCommand("SELECT count(*) from (SELECT Id from Stok_pokok UNION ALL SELECT Id from Stok_prodkopi) AS Stok", conn)
             cmd.ExecuteScalar()
             totalpokprodkopi = CInt(cmd.ExecuteScalar())
             SixthCount.Text = totalpokprodkopi.ToString()
@@ -209,6 +209,7 @@ Partial Public NotInheritable Class MainForm
         ds = New System.Data.DataSet
         dataAdapter.Fill(ds, "BindingSource1")
 
+        conn.Dispose()
         conn = Nothing
         FetchFirstCount()
         FetchSecondCount()
@@ -246,6 +247,7 @@ Partial Public NotInheritable Class MainForm
         ds = New System.Data.DataSet
         dataAdapter.Fill(ds, "BindingSource1")
 
+        oConn.Dispose()
         oConn = Nothing
         FetchFirstCount()
         FetchSecondCount()

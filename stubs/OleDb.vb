@@ -46,8 +46,12 @@ Namespace System.Data.OleDb
         End Sub
     End Class
 
+    ''' <summary>
+    ''' Holds the text, connection and parameters. Each run is on a copy that is disposed after it,
+    ''' so that, as with Jet, closing the connection releases the database file.
+    ''' </summary>
     Public Class OleDbCommand
-        Friend ReadOnly Inner As SqliteCommand
+        Private ReadOnly Inner As SqliteCommand
 
         Public Sub New(sql As String, connection As OleDbConnection)
             Inner = New SqliteCommand(sql, connection.Inner)
@@ -62,28 +66,40 @@ Namespace System.Data.OleDb
             End Get
         End Property
 
+        Friend Function Copy() As SqliteCommand
+            Return DirectCast(Inner.Clone(), SqliteCommand)
+        End Function
+
         Public Function ExecuteNonQuery() As Integer
-            Return Inner.ExecuteNonQuery()
+            Using command As SqliteCommand = Copy()
+                Return command.ExecuteNonQuery()
+            End Using
         End Function
 
         Public Function ExecuteScalar() As Object
-            Return Inner.ExecuteScalar()
+            Using command As SqliteCommand = Copy()
+                Return command.ExecuteScalar()
+            End Using
         End Function
     End Class
 
     Public Class OleDbDataAdapter
-        Private ReadOnly inner As SqliteDataAdapter
+        Private ReadOnly command As OleDbCommand
 
         Public Sub New(command As OleDbCommand)
-            inner = New SqliteDataAdapter(command.Inner)
+            Me.command = command
         End Sub
 
         Public Function Fill(dataSet As DataSet, srcTable As String) As Integer
-            Return inner.Fill(dataSet, srcTable)
+            Using copy As SqliteCommand = command.Copy()
+                Return New SqliteDataAdapter(copy).Fill(dataSet, srcTable)
+            End Using
         End Function
 
         Public Function Fill(dataTable As DataTable) As Integer
-            Return inner.Fill(dataTable)
+            Using copy As SqliteCommand = command.Copy()
+                Return New SqliteDataAdapter(copy).Fill(dataTable)
+            End Using
         End Function
     End Class
 

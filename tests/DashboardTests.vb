@@ -21,7 +21,8 @@ Public Class DashboardTests
     Public Sub OpeningShowsTheCountOfEachCardsQuery()
         MakeDatabase("Monitoring.mdb", Rows)
         Assert.True(StartHost().scan)
-        Assert.Equal({"3", "2", "4", "2", "1", "2"}, Cards())
+        Assert.Equal({"3", "2", "4", "2", "1", "5"}, Cards())
+        Assert.Equal(0, OpenHandles("Monitoring.mdb"))
     End Sub
 
     <Fact>
@@ -38,8 +39,9 @@ Public Class DashboardTests
         Query("Monitoring.mdb", "INSERT INTO Monipermohonan (Jenis) VALUES ('PKK')")
         Query("Monitoring.mdb", "DELETE FROM Stok_pokok WHERE Id = 1")
         My.Forms.MainForm.RefreshButton.PerformClick()
-        Assert.Equal({"4", "2", "3", "3", "1", "2"}, Cards())
+        Assert.Equal({"4", "2", "3", "3", "1", "4"}, Cards())
         Assert.Equal("Data Di Kemaskini !", host.Label13.Text)
+        Assert.Equal(0, OpenHandles("Monitoring.mdb"))
     End Sub
 
     <Fact>
@@ -49,7 +51,7 @@ Public Class DashboardTests
         host.scan = False
         Query("Monitoring.mdb", "INSERT INTO Monipermohonan (Jenis) VALUES ('PKK')")
         My.Forms.MainForm.RefreshButton.PerformClick()
-        Assert.Equal({"3", "2", "4", "2", "1", "2"}, Cards())
+        Assert.Equal({"3", "2", "4", "2", "1", "5"}, Cards())
         Assert.Equal("Sila Pilih Fail !", host.Label13.Text)
     End Sub
 End Class

@@ -32,6 +32,14 @@ Public Module Harness
         File.Delete(Path.Combine(Folder, name))
     End Sub
 
+    ''' <summary>
+    ''' Counts the handles that this process holds open on the named file in the program folder.
+    ''' </summary>
+    Public Function OpenHandles(name As String) As Integer
+        Dim file As String = Path.Combine(Folder, name)
+        Return Directory.GetFiles("/proc/self/fd").Count(Function(fd) Mono.Unix.UnixPath.TryReadLink(fd) = file)
+    End Function
+
     Public Function Query(name As String, sql As String) As Object
         Using connection As New SqliteConnection("Data Source=" & Path.Combine(Folder, name))
             connection.Open()

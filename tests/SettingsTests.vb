@@ -108,9 +108,10 @@ Public Class SettingsTests
     Public Sub TheCopyButtonsPutTheirTextOnTheClipboard()
         OpenSettings()
         Dim settings As ActivationForm = My.Forms.ActivationForm
+        Assert.Empty(Answering(Sub() settings.CopyKeyButton.PerformClick()))
         settings.KeyTextBox.Text = "WXYZ-9876"
-        ' The first interface here is the loopback, whose address is empty, and the clipboard
-        ' refuses empty text; a network card's address shows instead on most machines.
+        ' The first interface here is the loopback, whose address is empty; a network card's
+        ' address shows instead on most machines.
         If settings.MacAddressLabel.Text = "" Then settings.MacAddressLabel.Text = "0A1B2C3D4E5F"
         For Each copy In {(settings.CopyHostNameButton, settings.HostNameLabel.Text), (settings.CopyMacAddressButton, settings.LicenseValueLabel.Text),
                           (settings.CopyLicenseButton, settings.MacAddressLabel.Text), (settings.CopyKeyButton, "WXYZ-9876")}
