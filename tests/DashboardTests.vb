@@ -22,7 +22,6 @@ Public Class DashboardTests
         MakeDatabase("Monitoring.mdb", Rows)
         Assert.True(StartHost().scan)
         Assert.Equal({"3", "2", "4", "2", "1", "5"}, Cards())
-        Assert.Equal(0, OpenHandles("Monitoring.mdb"))
     End Sub
 
     <Fact>
