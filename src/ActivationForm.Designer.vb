@@ -315,7 +315,7 @@ Partial Class ActivationForm
         Me.OpenThirdSiteButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OpenThirdSiteButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpenThirdSiteButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.OpenThirdSiteButton.Image = ImageResources.LoadBitmapEd()
+        Me.OpenThirdSiteButton.Image = ImageResources.LoadBitmapInfo()
         Me.OpenThirdSiteButton.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.OpenThirdSiteButton.Location = New System.Drawing.Point(393, 286)
         Me.OpenThirdSiteButton.Name = "OpenThirdSiteButton"
@@ -332,7 +332,7 @@ Partial Class ActivationForm
         Me.CopyKeyButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.CopyKeyButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CopyKeyButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.CopyKeyButton.Image = ImageResources.LoadBitmapEz()
+        Me.CopyKeyButton.Image = ImageResources.LoadBitmap32()
         Me.CopyKeyButton.Location = New System.Drawing.Point(25, 226)
         Me.CopyKeyButton.Name = "CopyKeyButton"
         Me.CopyKeyButton.Size = New System.Drawing.Size(40, 30)
@@ -346,7 +346,7 @@ Partial Class ActivationForm
         Me.CopyMacAddressButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.CopyMacAddressButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CopyMacAddressButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.CopyMacAddressButton.Image = ImageResources.LoadBitmapEz()
+        Me.CopyMacAddressButton.Image = ImageResources.LoadBitmap32()
         Me.CopyMacAddressButton.Location = New System.Drawing.Point(25, 140)
         Me.CopyMacAddressButton.Name = "CopyMacAddressButton"
         Me.CopyMacAddressButton.Size = New System.Drawing.Size(40, 30)
@@ -360,7 +360,7 @@ Partial Class ActivationForm
         Me.CopyLicenseButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.CopyLicenseButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CopyLicenseButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.CopyLicenseButton.Image = ImageResources.LoadBitmapEz()
+        Me.CopyLicenseButton.Image = ImageResources.LoadBitmap32()
         Me.CopyLicenseButton.Location = New System.Drawing.Point(25, 173)
         Me.CopyLicenseButton.Name = "CopyLicenseButton"
         Me.CopyLicenseButton.Size = New System.Drawing.Size(40, 30)
@@ -374,7 +374,7 @@ Partial Class ActivationForm
         Me.CopyHostNameButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.CopyHostNameButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CopyHostNameButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.CopyHostNameButton.Image = ImageResources.LoadBitmapEz()
+        Me.CopyHostNameButton.Image = ImageResources.LoadBitmap32()
         Me.CopyHostNameButton.Location = New System.Drawing.Point(25, 107)
         Me.CopyHostNameButton.Name = "CopyHostNameButton"
         Me.CopyHostNameButton.Size = New System.Drawing.Size(40, 30)
@@ -388,7 +388,7 @@ Partial Class ActivationForm
         Me.OpenSecondarySiteButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OpenSecondarySiteButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpenSecondarySiteButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.OpenSecondarySiteButton.Image = ImageResources.LoadBitmapFw()
+        Me.OpenSecondarySiteButton.Image = ImageResources.LoadBitmap55()
         Me.OpenSecondarySiteButton.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.OpenSecondarySiteButton.Location = New System.Drawing.Point(776, 262)
         Me.OpenSecondarySiteButton.Name = "OpenSecondarySiteButton"
@@ -405,7 +405,7 @@ Partial Class ActivationForm
         Me.OpenPrimarySiteButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OpenPrimarySiteButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpenPrimarySiteButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.OpenPrimarySiteButton.Image = ImageResources.LoadBitmapFl()
+        Me.OpenPrimarySiteButton.Image = ImageResources.LoadBitmap44()
         Me.OpenPrimarySiteButton.Location = New System.Drawing.Point(319, 424)
         Me.OpenPrimarySiteButton.Name = "OpenPrimarySiteButton"
         Me.OpenPrimarySiteButton.Size = New System.Drawing.Size(150, 40)
@@ -420,7 +420,7 @@ Partial Class ActivationForm
         Me.RetryButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.RetryButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RetryButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.RetryButton.Image = ImageResources.LoadBitmapEn()
+        Me.RetryButton.Image = ImageResources.LoadBitmapRemove()
         Me.RetryButton.Location = New System.Drawing.Point(620, 218)
         Me.RetryButton.Name = "RetryButton"
         Me.RetryButton.Size = New System.Drawing.Size(150, 40)
@@ -435,7 +435,7 @@ Partial Class ActivationForm
         Me.CheckUpdateButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.CheckUpdateButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CheckUpdateButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.CheckUpdateButton.Image = ImageResources.LoadBitmapFw()
+        Me.CheckUpdateButton.Image = ImageResources.LoadBitmap55()
         Me.CheckUpdateButton.Location = New System.Drawing.Point(776, 218)
         Me.CheckUpdateButton.Name = "CheckUpdateButton"
         Me.CheckUpdateButton.Size = New System.Drawing.Size(150, 40)
@@ -446,7 +446,7 @@ Partial Class ActivationForm
         '
         'LogoPictureBox
         '
-        Me.LogoPictureBox.Image = ImageResources.LoadBitmapFh()
+        Me.LogoPictureBox.Image = ImageResources.LoadBitmap40()
         Me.LogoPictureBox.Location = New System.Drawing.Point(25, 25)
         Me.LogoPictureBox.Name = "LogoPictureBox"
         Me.LogoPictureBox.Size = New System.Drawing.Size(490, 65)
@@ -459,7 +459,7 @@ Partial Class ActivationForm
         Me.OpenSupportButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OpenSupportButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OpenSupportButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.OpenSupportButton.Image = ImageResources.LoadBitmapFl()
+        Me.OpenSupportButton.Image = ImageResources.LoadBitmap44()
         Me.OpenSupportButton.Location = New System.Drawing.Point(858, 424)
         Me.OpenSupportButton.Name = "OpenSupportButton"
         Me.OpenSupportButton.Size = New System.Drawing.Size(150, 40)

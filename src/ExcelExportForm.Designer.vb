@@ -253,7 +253,7 @@ Partial NotInheritable Class ExcelExportForm
         Me.ExportButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ExportButton.Font = New System.Drawing.Font("Segoe UI", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExportButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.ExportButton.Image = ImageResources.LoadBitmapFm()
+        Me.ExportButton.Image = ImageResources.LoadBitmap45()
         Me.ExportButton.Location = New System.Drawing.Point(513, 406)
         Me.ExportButton.Name = "scanbtn"
         Me.ExportButton.Size = New System.Drawing.Size(166, 42)
@@ -268,7 +268,7 @@ Partial NotInheritable Class ExcelExportForm
         Me.DeleteButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.DeleteButton.Font = New System.Drawing.Font("Segoe UI", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeleteButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.DeleteButton.Image = ImageResources.LoadBitmapEq()
+        Me.DeleteButton.Image = ImageResources.LoadBitmapSaveAs16()
         Me.DeleteButton.Location = New System.Drawing.Point(247, 406)
         Me.DeleteButton.Name = "msconbtn"
         Me.DeleteButton.Size = New System.Drawing.Size(166, 42)
@@ -283,7 +283,7 @@ Partial NotInheritable Class ExcelExportForm
         Me.LoadButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.LoadButton.Font = New System.Drawing.Font("Segoe UI", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.LoadButton.Image = ImageResources.LoadBitmapEr()
+        Me.LoadButton.Image = ImageResources.LoadBitmapSetting()
         Me.LoadButton.Location = New System.Drawing.Point(685, 406)
         Me.LoadButton.Name = "CloseBrw"
         Me.LoadButton.Size = New System.Drawing.Size(165, 42)
@@ -298,7 +298,7 @@ Partial NotInheritable Class ExcelExportForm
         Me.ImportButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ImportButton.Font = New System.Drawing.Font("Segoe UI", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ImportButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.ImportButton.Image = ImageResources.LoadBitmapEn()
+        Me.ImportButton.Image = ImageResources.LoadBitmapRemove()
         Me.ImportButton.Location = New System.Drawing.Point(76, 406)
         Me.ImportButton.Name = "btndnstopc"
         Me.ImportButton.Size = New System.Drawing.Size(165, 42)
@@ -309,7 +309,7 @@ Partial NotInheritable Class ExcelExportForm
         '
         'LogoPicture
         '
-        Me.LogoPicture.Image = ImageResources.LoadBitmapEw()
+        Me.LogoPicture.Image = ImageResources.LoadBitmapTypeTree16()
         Me.LogoPicture.Location = New System.Drawing.Point(25, 25)
         Me.LogoPicture.Name = "PictureBox1"
         Me.LogoPicture.Size = New System.Drawing.Size(490, 65)

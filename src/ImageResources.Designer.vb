@@ -43,7 +43,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapAcn() As System.Drawing.Bitmap
+    Friend Function LoadBitmapAdd() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("add", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -51,7 +51,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapDv() As System.Drawing.Bitmap
+    Friend Function LoadBitmapMitaria16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("mitaria16", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -59,7 +59,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapDw() As System.Drawing.Bitmap
+    Friend Function LoadBitmapBottomDown() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bottom_down", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -67,7 +67,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapDx() As System.Drawing.Bitmap
+    Friend Function LoadBitmapBottomUp() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bottom_up", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -75,7 +75,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapDy() As System.Drawing.Bitmap
+    Friend Function LoadBitmapConfirm() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("confirm", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -83,7 +83,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapDz() As System.Drawing.Bitmap
+    Friend Function LoadBitmapDelete() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("delete", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -91,7 +91,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEa() As System.Drawing.Bitmap
+    Friend Function LoadBitmapDelete20() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("delete20", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -99,7 +99,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEb() As System.Drawing.Bitmap
+    Friend Function LoadBitmapFrame() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("frame", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -107,7 +107,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEc() As System.Drawing.Bitmap
+    Friend Function LoadBitmapFrame16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("frame16", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -115,7 +115,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEd() As System.Drawing.Bitmap
+    Friend Function LoadBitmapInfo() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("info", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -123,7 +123,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEe() As System.Drawing.Bitmap
+    Friend Function LoadBitmapInformation() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("information", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -131,7 +131,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEf() As System.Drawing.Bitmap
+    Friend Function LoadBitmapJson() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("json", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -139,7 +139,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEg() As System.Drawing.Bitmap
+    Friend Function LoadBitmapMinimize() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("minimize", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -147,7 +147,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEh() As System.Drawing.Bitmap
+    Friend Function LoadBitmapMonitor() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("monitor", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -155,7 +155,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEi() As System.Drawing.Bitmap
+    Friend Function LoadBitmapMonitor16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("monitor16", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -163,7 +163,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEj() As System.Drawing.Bitmap
+    Friend Function LoadBitmapMonitor32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("monitor32", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -171,7 +171,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEk() As System.Drawing.Bitmap
+    Friend Function LoadBitmapNext() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("next", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -179,7 +179,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEl() As System.Drawing.Bitmap
+    Friend Function LoadBitmapPlay() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("play", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -187,7 +187,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEm() As System.Drawing.Bitmap
+    Friend Function LoadBitmapQuickAccessBox16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("quick_access_box16", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -195,7 +195,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEn() As System.Drawing.Bitmap
+    Friend Function LoadBitmapRemove() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("remove", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -203,7 +203,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEo() As System.Drawing.Bitmap
+    Friend Function LoadBitmapRestoreDown() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("restore_Down", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -211,7 +211,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEp() As System.Drawing.Bitmap
+    Friend Function LoadBitmapSaveAs() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("saveas", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -219,7 +219,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEq() As System.Drawing.Bitmap
+    Friend Function LoadBitmapSaveAs16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("saveas16", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -227,7 +227,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEr() As System.Drawing.Bitmap
+    Friend Function LoadBitmapSetting() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("setting", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -235,7 +235,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEs() As System.Drawing.Bitmap
+    Friend Function LoadBitmapShape() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("shape", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -243,7 +243,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEt() As System.Drawing.Bitmap
+    Friend Function LoadBitmapStart() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("start", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -251,7 +251,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEu() As System.Drawing.Bitmap
+    Friend Function LoadBitmapStop() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("stop_", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -259,7 +259,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEv() As System.Drawing.Bitmap
+    Friend Function LoadBitmapTick() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("tick", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -267,7 +267,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEw() As System.Drawing.Bitmap
+    Friend Function LoadBitmapTypeTree16() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Type_Tree16", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -275,7 +275,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEx() As System.Drawing.Bitmap
+    Friend Function LoadBitmapTypeTree32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("Type_Tree32", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -283,7 +283,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEy() As System.Drawing.Bitmap
+    Friend Function LoadBitmapUser() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("user", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -291,7 +291,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapEz() As System.Drawing.Bitmap
+    Friend Function LoadBitmap32() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap32", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -299,7 +299,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFa() As System.Drawing.Bitmap
+    Friend Function LoadBitmap33() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap33", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -307,7 +307,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFb() As System.Drawing.Bitmap
+    Friend Function LoadBitmap34() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap34", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -315,7 +315,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFc() As System.Drawing.Bitmap
+    Friend Function LoadBitmap35() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap35", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -323,7 +323,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFd() As System.Drawing.Bitmap
+    Friend Function LoadBitmap36() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap36", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -331,7 +331,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFe() As System.Drawing.Bitmap
+    Friend Function LoadBitmap37() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap37", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -339,7 +339,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFf() As System.Drawing.Bitmap
+    Friend Function LoadBitmap38() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap38", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -347,7 +347,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFg() As System.Drawing.Bitmap
+    Friend Function LoadBitmap39() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap39", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -355,7 +355,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFh() As System.Drawing.Bitmap
+    Friend Function LoadBitmap40() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap40", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -363,7 +363,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFi() As System.Drawing.Bitmap
+    Friend Function LoadBitmap41() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap41", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -371,7 +371,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFj() As System.Drawing.Bitmap
+    Friend Function LoadBitmap42() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap42", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -379,7 +379,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFk() As System.Drawing.Bitmap
+    Friend Function LoadBitmap43() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap43", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -387,7 +387,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFl() As System.Drawing.Bitmap
+    Friend Function LoadBitmap44() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap44", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -395,7 +395,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFm() As System.Drawing.Bitmap
+    Friend Function LoadBitmap45() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap45", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -403,7 +403,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFn() As System.Drawing.Bitmap
+    Friend Function LoadBitmap46() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap46", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -411,7 +411,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFo() As System.Drawing.Bitmap
+    Friend Function LoadBitmap47() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap47", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -419,7 +419,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFp() As System.Drawing.Bitmap
+    Friend Function LoadBitmap48() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap48", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -427,7 +427,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFq() As System.Drawing.Bitmap
+    Friend Function LoadBitmap49() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap49", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -435,7 +435,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFr() As System.Drawing.Bitmap
+    Friend Function LoadBitmap50() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap50", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -443,7 +443,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFs() As System.Drawing.Bitmap
+    Friend Function LoadBitmap51() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap51", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -451,7 +451,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFt() As System.Drawing.Bitmap
+    Friend Function LoadBitmap52() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap52", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -459,7 +459,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFu() As System.Drawing.Bitmap
+    Friend Function LoadBitmap53() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap53", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -467,7 +467,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFv() As System.Drawing.Bitmap
+    Friend Function LoadBitmap54() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap54", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -475,7 +475,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFw() As System.Drawing.Bitmap
+    Friend Function LoadBitmap55() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap55", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -483,7 +483,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFx() As System.Drawing.Bitmap
+    Friend Function LoadBitmap56() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap56", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -491,7 +491,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFy() As System.Drawing.Bitmap
+    Friend Function LoadBitmap57() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap57", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -499,7 +499,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapFz() As System.Drawing.Bitmap
+    Friend Function LoadBitmap58() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap58", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -507,7 +507,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapGa() As System.Drawing.Bitmap
+    Friend Function LoadBitmap59() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap59", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -515,7 +515,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapGb() As System.Drawing.Bitmap
+    Friend Function LoadBitmap60() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap60", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
@@ -523,7 +523,7 @@ Friend Module ImageResources
     '''<summary>
     '''  Looks up a localized resource of type System.Drawing.Bitmap.
     '''</summary>
-    Friend Function LoadBitmapGc() As System.Drawing.Bitmap
+    Friend Function LoadBitmap61() As System.Drawing.Bitmap
         Dim obj As Object = GetResourceManager().GetObject("bitmap61", resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
