@@ -14,7 +14,7 @@ Public Class ExcelExportForm
     Public LastMessage As String
     Public Connection As New OleDbConnection
     Public Reader As OleDbDataReader
-    Dim dscmd As OleDbDataAdapter
+    Dim dataAdapter As OleDbDataAdapter
     Dim DS As DataSet
 
     Sub New()
@@ -30,19 +30,19 @@ Public Class ExcelExportForm
     End Sub
 
 
-    Private Sub dslistelerikapatma(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub ExcelExportForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         ScannerBridge.Fill(RecordData.Scan)
         HostForm.MenuControlStatus.Text = ""
         If HostForm.acilis Then
             ReloadData()
             DataGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-            For Each columm As DataGridViewColumn In DataGrid.Columns
+            For Each column As DataGridViewColumn In DataGrid.Columns
 
-                Dim w As Integer = TextRenderer.MeasureText(columm.HeaderText, DataGrid.Font).Width
+                Dim w As Integer = TextRenderer.MeasureText(column.HeaderText, DataGrid.Font).Width
 
                 For Each row As DataGridViewRow In DataGrid.Rows
-                    If row.Cells.Count > columm.Index Then
-                        Dim value = row.Cells(columm.Index).Value
+                    If row.Cells.Count > column.Index Then
+                        Dim value = row.Cells(column.Index).Value
                         If value IsNot Nothing Then
                             Dim valueWidth = TextRenderer.MeasureText(value.ToString(), DataGrid.Font).Width
                             w = System.Math.Max(w, valueWidth)
@@ -50,19 +50,19 @@ Public Class ExcelExportForm
                     End If
                 Next
 
-                columm.Width = w + 30
+                column.Width = w + 30
 
             Next
         End If
     End Sub
     Private Sub ResizeColumns(dgv As DataGridView)
-        For Each columm As DataGridViewColumn In dgv.Columns
+        For Each column As DataGridViewColumn In dgv.Columns
 
-            Dim w As Integer = TextRenderer.MeasureText(columm.HeaderText, dgv.Font).Width
+            Dim w As Integer = TextRenderer.MeasureText(column.HeaderText, dgv.Font).Width
 
             For Each row As DataGridViewRow In dgv.Rows
-                If row.Cells.Count > columm.Index Then
-                    Dim value = row.Cells(columm.Index).Value
+                If row.Cells.Count > column.Index Then
+                    Dim value = row.Cells(column.Index).Value
                     If value IsNot Nothing Then
                         Dim valueWidth = TextRenderer.MeasureText(value.ToString(), dgv.Font).Width
                         w = System.Math.Max(w, valueWidth)
@@ -70,11 +70,11 @@ Public Class ExcelExportForm
                 End If
             Next
 
-            columm.Width = w + 10
+            column.Width = w + 10
         Next
     End Sub
 
-    Private Sub bunuoldugunugorencemtu(sender As Object, e As EventArgs)
+    Private Sub RunCheckRows(sender As Object, e As EventArgs)
         CheckRows()
     End Sub
 
@@ -86,11 +86,11 @@ Public Class ExcelExportForm
             Exit Sub
         End If
         Dim dbconnect As New OleDbConnection("Provider=Microsoft.ACE.OleDb.12.0;Data Source=" & My.Application.Info.DirectoryPath & "\monitorpackdb.accdb")
-        Dim yenile As New OleDb.OleDbCommand("DELETE FROM Scan", dbconnect)
+        Dim deleteAll As New OleDb.OleDbCommand("DELETE FROM Scan", dbconnect)
         dbconnect.Open()
-        yenile.ExecuteNonQuery()
-        Dim scmd As New OleDbCommandBuilder(dscmd)
-        yenile.Connection.Close()
+        deleteAll.ExecuteNonQuery()
+        Dim commandBuilder As New OleDbCommandBuilder(dataAdapter)
+        deleteAll.Connection.Close()
         dbconnect.Close()
         dbconnect = Nothing
         HostForm.MenuControlStatus.Text = "Kontrol Bilgileri Kaldırılıyor..."
@@ -107,10 +107,10 @@ Public Class ExcelExportForm
         Dim dbConnectRead As New OleDbCommand("SELECT * FROM Scan", dbconnect)
         dbconnect.Open()
         dbConnectRead.ExecuteNonQuery()
-        dscmd = New OleDbDataAdapter(dbConnectRead)
-        Dim scmd As New OleDbCommandBuilder(dscmd)
+        dataAdapter = New OleDbDataAdapter(dbConnectRead)
+        Dim commandBuilder As New OleDbCommandBuilder(dataAdapter)
         DS = New DataSet
-        dscmd.Fill(DS, "Scan")
+        dataAdapter.Fill(DS, "Scan")
         DataGrid.DataSource = DS.Tables("Scan").DefaultView
         dbConnectRead.Connection.Close()
         dbConnectRead = Nothing
@@ -125,10 +125,10 @@ Public Class ExcelExportForm
         Dim dbConnectRead As New OleDbCommand("SELECT * FROM Scan", dbconnect)
         dbconnect.Open()
         dbConnectRead.ExecuteNonQuery()
-        dscmd = New OleDbDataAdapter(dbConnectRead)
-        Dim scmd As New OleDbCommandBuilder(dscmd)
+        dataAdapter = New OleDbDataAdapter(dbConnectRead)
+        Dim commandBuilder As New OleDbCommandBuilder(dataAdapter)
         DS = New DataSet
-        dscmd.Fill(DS, "Scan")
+        dataAdapter.Fill(DS, "Scan")
         DataGrid.DataSource = DS.Tables("Scan").DefaultView
         DataGrid.MultiSelect = True
         dbConnectRead.Connection.Close()

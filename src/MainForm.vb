@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 Partial Public NotInheritable Class MainForm
-    Dim envir As String = System.Net.Dns.GetHostName()
+    Dim ComputerName As String = System.Net.Dns.GetHostName()
     Public ReportTitle As String
     Public ReportSubtitle As String
     Public ReportNote As String
