@@ -55,32 +55,28 @@ Public NotInheritable Class ActivationForm
 
             Dim fileName As String = "BelraFen.exe"
 
-            Dim localAppVersion As String = String.Empty
-
             ' Environment.CurrentDirectory is the working directory, which need not be the
             ' executable's folder when the program is started from a shortcut.
-            Dim localVer As String = Path.Combine(Environment.CurrentDirectory, fileName)
-            If File.Exists(localVer) Then
-                Dim str As String = FileVersionInfo.GetVersionInfo(localVer).ProductVersion
-                Me.ProductVersionLabel.Text = str.ToString
+            Dim localFile As String = Path.Combine(Environment.CurrentDirectory, fileName)
+            If File.Exists(localFile) Then
+                Me.ProductVersionLabel.Text = FileVersionInfo.GetVersionInfo(localFile).ProductVersion
             Else
                 ' The check goes on after this message, comparing against whatever
                 ' ProductVersionLabel already shows.
                 MsgBox(fileName + " not found!")
             End If
 
-            Dim WebResponse As HttpWebResponse = DirectCast(DirectCast(WebRequest.Create("https://www.selvilor.it/static/belrafen/version"), HttpWebRequest).GetResponse(), HttpWebResponse)
-            Dim WebreaderVersion As New StreamReader(WebResponse.GetResponseStream)
+            Dim response As HttpWebResponse = DirectCast(WebRequest.Create("https://www.selvilor.it/static/belrafen/version").GetResponse(), HttpWebResponse)
+            Dim reader As New StreamReader(response.GetResponseStream)
 
-            localAppVersion = Application.ProductVersion
-            Dim res As String = WebreaderVersion.ReadToEnd()
-            WebResponse.Close()
+            Dim res As String = reader.ReadToEnd()
+            response.Close()
 
 
             Me.ProductVersionLabel.Update()
 
             ' The response body is shown verbatim, including any trailing line break.
-            Me.LatestVersionLabel.Text = res.ToString
+            Me.LatestVersionLabel.Text = res
 
             Me.LatestVersionLabel.Update()
             ' Compares the two label texts as version numbers, without the line break.
@@ -112,14 +108,14 @@ Public NotInheritable Class ActivationForm
     ''' </summary>
     Public Sub CheckRemoteVersion()
         Try
-            Dim WebResponse As HttpWebResponse = DirectCast(DirectCast(WebRequest.Create("https://www.selvilor.eu/Versione-Selvilor.txt"), HttpWebRequest).GetResponse(), HttpWebResponse)
-            Dim WebreaderVersion As New StreamReader(WebResponse.GetResponseStream)
+            Dim response As HttpWebResponse = DirectCast(WebRequest.Create("https://www.selvilor.eu/Versione-Selvilor.txt").GetResponse(), HttpWebResponse)
+            Dim reader As New StreamReader(response.GetResponseStream)
             Dim localAppVersion As String = Application.ProductVersion
-            Dim res As String = WebreaderVersion.ReadToEnd()
-            WebResponse.Close()
-            Me.LocalVersionValueLabel.Text = localAppVersion.ToString
+            Dim res As String = reader.ReadToEnd()
+            response.Close()
+            Me.LocalVersionValueLabel.Text = localAppVersion
             Me.LocalVersionValueLabel.Update()
-            Me.RemoteVersionValueLabel.Text = res.ToString
+            Me.RemoteVersionValueLabel.Text = res
 
             If New Version(Me.RemoteVersionValueLabel.Text.Trim()) > New Version(Me.LocalVersionValueLabel.Text) Then
                 Select Case MessageBox.Show("There is an update to install, do you want to open the download page?", "Update",
@@ -218,8 +214,7 @@ Public NotInheritable Class ActivationForm
 
         Me.CanProceed = False
 
-        Dim mozillaAssetId As String = Guid.NewGuid.ToString
-        Me.NoticeLabel.Text = mozillaAssetId.ToString
+        Me.NoticeLabel.Text = Guid.NewGuid.ToString
 
         ' Rows whose IdentifyingNumber is exactly M are excluded.
         Dim list As New ManagementObjectSearcher("select * from Win32_computersystemproduct where IdentifyingNumber <> 'M'", "root\CIMV2")
@@ -235,8 +230,7 @@ Public NotInheritable Class ActivationForm
             Me.LoadHostInfo()
 
 
-            Dim IpWAN As String = CStr(Me.GetMacAddress())
-            Me.MacAddressLabel.Text = IpWAN.ToString
+            Me.MacAddressLabel.Text = Me.GetMacAddress()
             ' Sets CanProceed and ActivationMode, which the branches below rely on.
             Me.CheckLicense()
 
@@ -337,7 +331,7 @@ Public NotInheritable Class ActivationForm
     ''' virtual adapter. The address prints as bare hex digits with no separators. With no
     ''' interfaces the index throws.
     ''' </summary>
-    Public Function GetMacAddress() As Object
+    Public Function GetMacAddress() As String
         Return NetworkInterface.GetAllNetworkInterfaces()(0).GetPhysicalAddress.ToString()
 
     End Function

@@ -334,7 +334,7 @@ Partial Class MainForm
         Me.RefreshButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.RefreshButton.Font = New System.Drawing.Font("", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RefreshButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.RefreshButton.Image = CType(ImageResources.LoadBitmapSetting(), System.Drawing.Image)
+        Me.RefreshButton.Image = ImageResources.LoadBitmapSetting()
         Me.RefreshButton.Location = New System.Drawing.Point(724, 376)
         Me.RefreshButton.Name = "RefreshButton"
         Me.RefreshButton.Size = New System.Drawing.Size(150, 40)
@@ -345,7 +345,7 @@ Partial Class MainForm
         '
         'Logo
         '
-        Me.Logo.Image = CType(ImageResources.LoadBitmapStop(), System.Drawing.Image)
+        Me.Logo.Image = ImageResources.LoadBitmapStop()
         Me.Logo.Location = New System.Drawing.Point(25, 25)
         Me.Logo.Name = "Logo"
         Me.Logo.Size = New System.Drawing.Size(511, 65)

@@ -93,7 +93,7 @@ Partial Public NotInheritable Class MainForm
         Finally
             ' Disposing in Finally closes the connection even when Open or the query throws; the
             ' exception still reaches the caller.
-            DirectCast(conn, IDisposable).Dispose()
+            conn.Dispose()
         End Try
     End Function
     Public Function FetchSecondCount() As Integer
@@ -108,7 +108,7 @@ Partial Public NotInheritable Class MainForm
             conn.Close()
 
         Finally
-            DirectCast(conn, IDisposable).Dispose()
+            conn.Dispose()
         End Try
     End Function
     Public Function FetchThirdCount() As Integer
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class MainForm
             conn.Close()
 
         Finally
-            DirectCast(conn, IDisposable).Dispose()
+            conn.Dispose()
         End Try
     End Function
     Public Function FetchFifthCount() As Integer
@@ -140,7 +140,7 @@ Partial Public NotInheritable Class MainForm
             conn.Close()
 
         Finally
-            DirectCast(conn, IDisposable).Dispose()
+            conn.Dispose()
         End Try
     End Function
     Public Function FetchFourthCount() As Integer
@@ -157,7 +157,7 @@ Partial Public NotInheritable Class MainForm
             conn.Close()
 
         Finally
-            DirectCast(conn, IDisposable).Dispose()
+            conn.Dispose()
         End Try
     End Function
     Public Function FetchSixthCount() As Integer
@@ -173,7 +173,7 @@ Partial Public NotInheritable Class MainForm
             conn.Close()
 
         Finally
-            DirectCast(conn, IDisposable).Dispose()
+            conn.Dispose()
         End Try
     End Function
 
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class MainForm
             conn.Close()
 
         Finally
-            DirectCast(conn, IDisposable).Dispose()
+            conn.Dispose()
         End Try
     End Function
 
