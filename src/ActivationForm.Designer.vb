@@ -48,8 +48,8 @@ Partial Class ActivationForm
         Me.LatestVersionCaption = New System.Windows.Forms.Label()
         Me.OpenThirdSiteButton = New System.Windows.Forms.Button()
         Me.CopyKeyButton = New System.Windows.Forms.Button()
+        Me.CopySerialButton = New System.Windows.Forms.Button()
         Me.CopyMacAddressButton = New System.Windows.Forms.Button()
-        Me.CopyLicenseButton = New System.Windows.Forms.Button()
         Me.CopyHostNameButton = New System.Windows.Forms.Button()
         Me.OpenSecondarySiteButton = New System.Windows.Forms.Button()
         Me.OpenPrimarySiteButton = New System.Windows.Forms.Button()
@@ -340,6 +340,20 @@ Partial Class ActivationForm
         Me.CopyKeyButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
         Me.CopyKeyButton.UseVisualStyleBackColor = True
         '
+        'CopySerialButton
+        '
+        Me.CopySerialButton.FlatAppearance.BorderSize = 0
+        Me.CopySerialButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.CopySerialButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CopySerialButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.CopySerialButton.Image = ImageResources.LoadBitmap32()
+        Me.CopySerialButton.Location = New System.Drawing.Point(25, 140)
+        Me.CopySerialButton.Name = "CopySerialButton"
+        Me.CopySerialButton.Size = New System.Drawing.Size(40, 30)
+        Me.CopySerialButton.TabIndex = 135
+        Me.CopySerialButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
+        Me.CopySerialButton.UseVisualStyleBackColor = True
+        '
         'CopyMacAddressButton
         '
         Me.CopyMacAddressButton.FlatAppearance.BorderSize = 0
@@ -347,26 +361,12 @@ Partial Class ActivationForm
         Me.CopyMacAddressButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CopyMacAddressButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
         Me.CopyMacAddressButton.Image = ImageResources.LoadBitmap32()
-        Me.CopyMacAddressButton.Location = New System.Drawing.Point(25, 140)
+        Me.CopyMacAddressButton.Location = New System.Drawing.Point(25, 173)
         Me.CopyMacAddressButton.Name = "CopyMacAddressButton"
         Me.CopyMacAddressButton.Size = New System.Drawing.Size(40, 30)
-        Me.CopyMacAddressButton.TabIndex = 135
+        Me.CopyMacAddressButton.TabIndex = 134
         Me.CopyMacAddressButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
         Me.CopyMacAddressButton.UseVisualStyleBackColor = True
-        '
-        'CopyLicenseButton
-        '
-        Me.CopyLicenseButton.FlatAppearance.BorderSize = 0
-        Me.CopyLicenseButton.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.CopyLicenseButton.Font = New System.Drawing.Font("Bebas Neue", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CopyLicenseButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(126, Byte), Integer), CType(CType(249, Byte), Integer))
-        Me.CopyLicenseButton.Image = ImageResources.LoadBitmap32()
-        Me.CopyLicenseButton.Location = New System.Drawing.Point(25, 173)
-        Me.CopyLicenseButton.Name = "CopyLicenseButton"
-        Me.CopyLicenseButton.Size = New System.Drawing.Size(40, 30)
-        Me.CopyLicenseButton.TabIndex = 134
-        Me.CopyLicenseButton.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
-        Me.CopyLicenseButton.UseVisualStyleBackColor = True
         '
         'CopyHostNameButton
         '
@@ -529,8 +529,8 @@ Partial Class ActivationForm
         Me.Controls.Add(Me.LocalVersionCaption)
         Me.Controls.Add(Me.OpenSupportButton)
         Me.Controls.Add(Me.CopyKeyButton)
+        Me.Controls.Add(Me.CopySerialButton)
         Me.Controls.Add(Me.CopyMacAddressButton)
-        Me.Controls.Add(Me.CopyLicenseButton)
         Me.Controls.Add(Me.CopyHostNameButton)
         Me.Controls.Add(Me.OpenThirdSiteButton)
         Me.Controls.Add(Me.OpenSecondarySiteButton)
@@ -601,8 +601,8 @@ Partial Class ActivationForm
     Friend WithEvents OpenSecondarySiteButton As Button
     Friend WithEvents OpenThirdSiteButton As Button
     Friend WithEvents CopyHostNameButton As Button
-    Friend WithEvents CopyLicenseButton As Button
     Friend WithEvents CopyMacAddressButton As Button
+    Friend WithEvents CopySerialButton As Button
     Friend WithEvents CopyKeyButton As Button
     Friend WithEvents OpenSupportButton As Button
     Friend WithEvents RemoteVersionCaption As Label

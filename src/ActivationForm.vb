@@ -170,8 +170,8 @@ Public NotInheritable Class ActivationForm
         Me.HintToolTip.SetToolTip(Me.OpenSecondarySiteButton, "It will immediately erase the values of the host_name - hash - username")
 
         Me.HintToolTip.SetToolTip(Me.CopyHostNameButton, "It will be shown in a graphic window, position on the map, the ip currently set in the key BeWare, the publishing date of the key and duration in days")
+        Me.HintToolTip.SetToolTip(Me.CopySerialButton, "It will be shown in a graphic window, position on the map, the ip currently set in the key BeWare, the publishing date of the key and duration in days")
         Me.HintToolTip.SetToolTip(Me.CopyMacAddressButton, "It will be shown in a graphic window, position on the map, the ip currently set in the key BeWare, the publishing date of the key and duration in days")
-        Me.HintToolTip.SetToolTip(Me.CopyLicenseButton, "It will be shown in a graphic window, position on the map, the ip currently set in the key BeWare, the publishing date of the key and duration in days")
         Me.HintToolTip.SetToolTip(Me.CopyKeyButton, "It will be shown in a graphic window, position on the map, the ip currently set in the key BeWare, the publishing date of the key and duration in days")
 
         If My.Computer.FileSystem.DirectoryExists(Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) + "\netserver") Then
@@ -1084,13 +1084,13 @@ Public NotInheritable Class ActivationForm
         MsgBox("Text copied!", MsgBoxStyle.Information, "OK")
     End Sub
 
-    Private Sub CopyMacAddressButton_Click(sender As Object, e As EventArgs) Handles CopyMacAddressButton.Click
+    Private Sub CopySerialButton_Click(sender As Object, e As EventArgs) Handles CopySerialButton.Click
         ' Copies the hardware serial shown in LicenseValueLabel.
         Clipboard.SetText(Me.LicenseValueLabel.Text)
         MsgBox("Text copied!", MsgBoxStyle.Information, "OK")
     End Sub
 
-    Private Sub CopyLicenseButton_Click(sender As Object, e As EventArgs) Handles CopyLicenseButton.Click
+    Private Sub CopyMacAddressButton_Click(sender As Object, e As EventArgs) Handles CopyMacAddressButton.Click
         ' Copies the network address shown in MacAddressLabel. Clipboard.SetText rejects an empty
         ' string, so an empty address copies nothing.
         If Me.MacAddressLabel.Text = String.Empty Then Return

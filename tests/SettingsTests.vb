@@ -113,8 +113,8 @@ Public Class SettingsTests
         ' The first interface here is the loopback, whose address is empty; a network card's
         ' address shows instead on most machines.
         If settings.MacAddressLabel.Text = "" Then settings.MacAddressLabel.Text = "0A1B2C3D4E5F"
-        For Each copy In {(settings.CopyHostNameButton, settings.HostNameLabel.Text), (settings.CopyMacAddressButton, settings.LicenseValueLabel.Text),
-                          (settings.CopyLicenseButton, settings.MacAddressLabel.Text), (settings.CopyKeyButton, "WXYZ-9876")}
+        For Each copy In {(settings.CopyHostNameButton, settings.HostNameLabel.Text), (settings.CopySerialButton, settings.LicenseValueLabel.Text),
+                          (settings.CopyMacAddressButton, settings.MacAddressLabel.Text), (settings.CopyKeyButton, "WXYZ-9876")}
             Clipboard.Clear()
             Assert.Equal({"Text copied!"}, Answering(Sub() copy.Item1.PerformClick()))
             Assert.Equal(copy.Item2, Clipboard.GetText())
